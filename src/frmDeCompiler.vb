@@ -131,17 +131,11 @@ Public Class frmDeCompiler
         ElseIf txtLogFileName.Text <> "" And radUnicode.Checked Then
             sCompilerCommand &= " -n " & Chr(34) & txtLogFileName.Text & Chr(34)
         End If
-        ' Only one message switch is passed here. Quiet mode wins, then -e, then -w, then -i. When
-        ' quiet mode is ticked, the other three boxes are also ticked, but only -q is sent.
-        If chkCompilerQuietMode.Checked Then
-            sCompilerCommand &= " -q"
-        ElseIf chkSuppressError.Checked Then
-            sCompilerCommand &= " -e"
-        ElseIf chkSuppressWarning.Checked Then
-            sCompilerCommand &= " -w"
-        ElseIf chkSuppressInformation.Checked Then
-            sCompilerCommand &= " -i"
-        End If
+        ' Each ticked box adds its own switch, so quiet mode here sends -q -e -w -i together.
+        If chkCompilerQuietMode.Checked Then sCompilerCommand &= " -q"
+        If chkSuppressError.Checked Then sCompilerCommand &= " -e"
+        If chkSuppressWarning.Checked Then sCompilerCommand &= " -w"
+        If chkSuppressInformation.Checked Then sCompilerCommand &= " -i"
         el.WriteToErrorLog("Compiler Command: " & sCompilerCommand, "", "Info")
         CompilerProcess.StartInfo.FileName = txtCompilerPath.Text
         CompilerProcess.StartInfo.Arguments = sCompilerCommand
@@ -286,7 +280,7 @@ Public Class frmDeCompiler
             .Title = "Select help compiler file name"
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 txtCompilerPath.Text = .FileName
-                sCompilerPath = txtCompilerPath.Text
+                My.Settings.CompilerFileName = txtCompilerPath.Text
             End If
         End With
     End Sub

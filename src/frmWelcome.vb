@@ -132,7 +132,7 @@ Public Class frmWelcome
         ' Example: with BaseFolder "C:\Help", "C:\Help\Manual" is listed as "Manual".
         For i = 0 To arrFolder.Length - 1
             ' kurzer name
-            strShortFolder = Replace(arrFolder(i), objProject.BaseFolder & "\", "")
+            strShortFolder = Path.GetFileName(arrFolder(i))
 
             ' und eintragen
             lstProjectName.Items.Add(strShortFolder)

@@ -61,6 +61,13 @@ Module modFunctions
 
     End Function
 
+    ''' <summary>
+    ''' Starts a new xHelpMarkup.log in the logger's project folder, whatever its log level.
+    ''' </summary>
+    Public Sub CreateNewLog(ByVal el As ErrorLogger)
+        File.WriteAllText(My.Computer.FileSystem.CombinePath(el.BaseFolder, "xHelpMarkup.log"), Now.ToString("yyyy-MM-dd HH:mm:ss") & " xHelpMarkup log started" & Environment.NewLine)
+    End Sub
+
     Function WriteIndentedXML(ByVal doc As Xml.XmlDocument) As String
         Dim strm As New System.IO.StringWriter
         Dim xmlWriter As New System.Xml.XmlTextWriter(strm)

@@ -58,9 +58,7 @@ Public Class Project
             Return m_sBaseFolder
         End Get
         Set(ByVal value As String)
-            ' Stores the parent of the value, not the value: setting "D:\Work\Help" keeps
-            ' "D:\Work".
-            m_sBaseFolder = IO.Path.GetDirectoryName(value)
+            m_sBaseFolder = value
 
         End Set
     End Property
