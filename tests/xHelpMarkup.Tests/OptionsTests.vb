@@ -26,4 +26,16 @@ Public Class OptionsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SavedSettingsComeBackAndTheOthersKeepTheirDefaults()
+        Dim settings As Global.xHelpMarkup.My.MySettings = Global.xHelpMarkup.My.MySettings.Default
+        settings.ProjectName = "Saved"
+        settings.Save()
+
+        Dim reloaded As New Global.xHelpMarkup.My.MySettings()
+        Assert.Equal("Saved", reloaded.ProjectName)
+        Assert.Equal("C:\xHelpMarkup Projects", reloaded.ProjectBaseFolder)
+        Assert.Equal(New Drawing.Size(800, 600), reloaded.MainFormSize)
+    End Sub
+
 End Class
