@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 Public Class frmDeCompiler
-    Dim sCompilerPath As String
     Private Sub frmDeCompiler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Only extended users may switch the log format. Otherwise the designer default of ANSI
         ' stays.
