@@ -98,7 +98,7 @@ Public Class frmEditor
 
     Private Sub cmdEditXsl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditXsl.Click
 
-        Process.Start("Notepad.exe", txtEditorXslFile.Text)
+        Process.Start("Notepad.exe", Chr(34) & txtEditorXslFile.Text & Chr(34))
     End Sub
 
     Private Sub tsButtonFindReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsButtonFindReplace.Click, lnkLabelFindReplace.Click

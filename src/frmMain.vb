@@ -291,8 +291,9 @@ Public Class frmMain
                 ' ImageList1, which holds entries 0 to 20.
                 intImageIndex = objFileService(arrFiles(i))
                 ' Replace compares case-sensitively by default and removes every match, not only
-                ' the leading one.
-                myItemInfo = ProjectListView.Items.Add(Replace(arrFiles(i), myProjectFolder, ""), intImageIndex)
+                ' the leading one. The item gets its sub-items before it is added, because the
+                ' column sorter reads the sorted column of each item that is added.
+                myItemInfo = New ListViewItem(Replace(arrFiles(i), myProjectFolder, ""), intImageIndex)
                 myItemInfo.SubItems.Add(System.IO.Path.GetExtension(arrFiles(i)))
                 myItemInfo.SubItems.Add(Replace(System.IO.Path.GetDirectoryName(arrFiles(i)) & "\", myProjectFolder, ""))
                 myFileInfo = My.Computer.FileSystem.GetFileInfo(arrFiles(i))
@@ -300,6 +301,7 @@ Public Class frmMain
                 ' bytes or more are not cut; they just go unpadded.
                 myItemInfo.SubItems.Add(myFileInfo.Length.ToString.PadLeft(7, " "))
                 myItemInfo.SubItems.Add(myFileInfo.LastWriteTime)
+                ProjectListView.Items.Add(myItemInfo)
             Next
 
             el.WriteToErrorLog("--------------- Project File List End   -----------------", "", TraceLevel.Info.ToString)
@@ -349,7 +351,7 @@ Public Class frmMain
 
     Private Sub mnuHelpShowErrorLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpShowErrorLog.Click
         ' Opens the log in el.BaseFolder, which follows the current project folder.
-        Call Process.Start("Notepad.exe", My.Computer.FileSystem.CombinePath(el.BaseFolder, "xHelpMarkup.log"))
+        Call Process.Start("Notepad.exe", Chr(34) & My.Computer.FileSystem.CombinePath(el.BaseFolder, "xHelpMarkup.log") & Chr(34))
     End Sub
 
     Private Sub mnuFileOpenProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileOpenProject.Click, tsOpenProject.Click
@@ -420,7 +422,7 @@ Public Class frmMain
                         Try
                             ' With AllDialogs the shell asks before replacing a file of the same
                             ' name. DoNothing makes a user cancel return without an exception.
-                            My.Computer.FileSystem.CopyFile(strSourceFile, strTargetFile, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                            FileIO.FileSystem.CopyFile(strSourceFile, strTargetFile, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                         Catch expSaveFile As Exception
                             MessageBox.Show("There was a file copy problem.", _
                                             "File Copy Error ..", MessageBoxButtons.OK, _
@@ -493,7 +495,7 @@ Public Class frmMain
 
             ElseIf strExt.ToLower.StartsWith(".h1") And (strExt.ToLower <> ".h1s") Then
 
-                Process.Start("Notepad.exe", objProject.CurrentFile)
+                Process.Start("Notepad.exe", Chr(34) & objProject.CurrentFile & Chr(34))
 
             Else
                 MessageBox.Show("Unknown file extension!", _

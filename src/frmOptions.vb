@@ -92,7 +92,7 @@ Public Class frmOptions
 
     Private Sub cmdShowErrorLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowErrorLog.Click
         ' The log file is expected in el.BaseFolder under the fixed name xHelpMarkup.log.
-        System.Diagnostics.Process.Start("Notepad.exe", My.Computer.FileSystem.CombinePath(el.BaseFolder, "xHelpMarkup.log"))
+        System.Diagnostics.Process.Start("Notepad.exe", Chr(34) & My.Computer.FileSystem.CombinePath(el.BaseFolder, "xHelpMarkup.log") & Chr(34))
     End Sub
 
     Private Sub btnBaseFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBaseFolder.Click

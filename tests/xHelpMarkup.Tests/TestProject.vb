@@ -53,4 +53,24 @@ Module TestProject
 
     Private newestWatcher As Threading.Timer
 
+    ''' <summary>
+    ''' Presses OK in the next file or folder dialog, as a user would, after typing sFileNames into
+    ''' its "File name" box when given.
+    ''' </summary>
+    Sub AcceptNextDialog(Optional ByVal sFileNames As String = Nothing)
+        Dim watcher As Threading.Timer = Nothing
+        watcher = New Threading.Timer(Sub()
+                                          Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
+                                          If dialog Is Nothing Then Exit Sub
+                                          watcher.Dispose()
+                                          dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                                                   If sFileNames IsNot Nothing Then dialog.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = sFileNames
+                                                                                   dialog.AcceptButton.PerformClick()
+                                                                               End Sub))
+                                      End Sub, Nothing, 200, 200)
+        dialogWatcher = watcher
+    End Sub
+
+    Private dialogWatcher As Threading.Timer
+
 End Module
