@@ -4,8 +4,8 @@ Public Class Features
 
         ' Outside the Try, so a schema that cannot be loaded throws to the caller.
         schema.Add(Nothing, sXmlSchemaFile)
+        Dim sr As Xml.XmlReader = Nothing
         Try
-            Dim sr As Xml.XmlReader
             Dim sr_settings As New Xml.XmlReaderSettings
             sr_settings.ValidationType = Xml.ValidationType.Schema
 
@@ -19,10 +19,11 @@ Public Class Features
             ' With no validation handler, the first error throws and is reported.
             While sr.Read()
             End While
-            sr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Validation Error ..", MessageBoxButtons.OK, MessageBoxIcon.Error)
             el.WriteToErrorLog("Validation Error:", ex.Message, TraceLevel.Error.ToString)
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
 
     End Sub

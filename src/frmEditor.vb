@@ -37,8 +37,9 @@ Public Class frmEditor
             doc.LoadXml(RichTextBoxFR1.Text)
             RichTextBoxFR1.Text = WriteIndentedXML(doc)
         Catch ex As System.Exception
-            ' On malformed XML the editor text is left unchanged and the error is only logged.
-            el.WriteToErrorLog("tsButtonPrettyFormat_Click Error", "", TraceLevel.Info.ToString)
+            ' On malformed XML the editor text is left unchanged; the error is shown and logged.
+            MessageBox.Show(ex.Message, "Pretty Format Error ..", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            el.WriteToErrorLog("tsButtonPrettyFormat_Click Error", ex.Message, TraceLevel.Error.ToString)
         End Try
 
     End Sub
@@ -84,7 +85,7 @@ Public Class frmEditor
         With OpenFileDialog1
             .DefaultExt = "xsl"
             .FileName = ""
-            .Filter = "XSLT Files (*.xsl; *.xslt)|*.xsl|All Files (*.*)|*.*"
+            .Filter = "XSLT Files (*.xsl; *.xslt)|*.xsl;*.xslt|All Files (*.*)|*.*"
             .CheckFileExists = False
             .InitialDirectory = My.Settings.TemplateBaseFolder
             .Title = "Enter XSL file name"
@@ -114,7 +115,7 @@ Public Class frmEditor
             RichTextBoxFR1.SaveFile(Application.StartupPath & "\tmp" & "\validate.txt", System.Windows.Forms.RichTextBoxStreamType.PlainText)
             Features.Validate(Application.StartupPath & "\tmp" & "\validate.txt", My.Settings.XmlSchemaFile)
         Catch ex As Exception
-            MessageBox.Show("Validation Error!")
+            MessageBox.Show("Validation Error!" & vbCrLf & ex.Message)
         End Try
 
     End Sub

@@ -213,7 +213,7 @@ Public Class frmMain
 
     Private Sub mnuViewToogleTaskPane_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewToogleTaskPane.Click
         My.Settings.ShowTaskPaneMainAtStart = Not My.Settings.ShowTaskPaneMainAtStart
-        tskPaneMain.Visible = Not My.Settings.ShowTaskPaneMainAtStart
+        tskPaneMain.Visible = My.Settings.ShowTaskPaneMainAtStart
     End Sub
 
     ''' <summary>
@@ -307,7 +307,7 @@ Public Class frmMain
             el.WriteToErrorLog("--------------- Project File List End   -----------------", "", TraceLevel.Info.ToString)
 
         Catch expSaveFile As Exception
-            el.WriteToErrorLog("This project folder is empty!", "", TraceLevel.Warning.ToString)
+            el.WriteToErrorLog("This project folder is empty!", expSaveFile.Message, TraceLevel.Warning.ToString)
         End Try
 
     End Sub
@@ -506,8 +506,9 @@ Public Class frmMain
             End If
 
         Catch expSaveFile As Exception
-            ' A failure from Process.Start is only logged; the user sees no message.
-            el.WriteToErrorLog("Open project file error!", "", TraceLevel.Error.ToString)
+            ' A failure from Process.Start is shown and logged with its cause.
+            MessageBox.Show(expSaveFile.Message, "Open project file error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            el.WriteToErrorLog("Open project file error!", expSaveFile.Message, TraceLevel.Error.ToString)
         End Try
 
     End Sub

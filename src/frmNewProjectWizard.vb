@@ -32,6 +32,7 @@ Public Class frmNewProjectWizard
         Else
             el.WriteToErrorLog("New project error  : " & txtWizardProjectName.Text, "", TraceLevel.Error.ToString)
             MessageBox.Show("New project error: " & txtWizardProjectName.Text, "Creating Project Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
         End If
     End Sub
 End Class

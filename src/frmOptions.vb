@@ -153,7 +153,7 @@ Public Class frmOptions
         ' Do not show the New Folder button.
         Me.FolderBrowserDialog1.ShowNewFolderButton = False
         ' Set the selected path.
-        Me.FolderBrowserDialog1.SelectedPath = objProject.BaseFolder
+        Me.FolderBrowserDialog1.SelectedPath = My.Settings.TemplateBaseFolder
         ' Display the dialog and read the result.
         If Me.FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
             Me.txtTemplateBaseFolder.Text = Me.FolderBrowserDialog1.SelectedPath

@@ -74,8 +74,7 @@ Public Class Project
             ' Splits a full path into base and name: "D:\Work\Help" gives base "D:\Work" and name
             ' "Help". With a trailing backslash the name comes out empty.
             m_sBaseFolder = IO.Path.GetDirectoryName(value)
-            ' The +1 skips the separator after the base folder.
-            Me.m_sName = value.Substring(m_sBaseFolder.Length + 1, value.Length - m_sBaseFolder.Length - 1)
+            Me.m_sName = IO.Path.GetFileName(value)
         End Set
     End Property
 

@@ -38,8 +38,14 @@ Public Class ProjectDialogTests
         NewProjectFolder()
         Using f As New frmNewProjectWizard()
             f.Show()
-            f.txtWizardProjectName.Text = "Wizarded"
             Dim shown As List(Of String) = DismissMessageBoxes()
+            ' An existing folder can't be created: the wizard stays on its first page.
+            f.txtWizardProjectName.Text = "Project"
+            f.WizardNewProject.Controls.OfType(Of Button).Single(Function(b) b.Text = "&Next >").PerformClick()
+            Assert.Same(f.Introduction, f.WizardNewProject.SelectedPage)
+            Assert.Contains("Creating Project Error", shown)
+
+            f.txtWizardProjectName.Text = "Wizarded"
             f.WizardNewProject.Controls.OfType(Of Button).Single(Function(b) b.Text = "&Next >").PerformClick()
             Assert.Same(f.Finish, f.WizardNewProject.SelectedPage)
             Assert.True(Directory.Exists(Path.Combine(objProject.BaseFolder, "Wizarded")))
