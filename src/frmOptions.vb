@@ -125,7 +125,7 @@ Public Class frmOptions
         End With
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboHelpPaneMethod.SelectedIndexChanged
+    Private Sub cboHelpPaneMethod_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboHelpPaneMethod.SelectedIndexChanged
         ' Only the search method takes user text; the other methods open fixed help topics.
         If Me.cboHelpPaneMethod.Text = "DisplaySearchResults" Then
             Me.txtSearchString.Enabled = True

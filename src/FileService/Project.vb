@@ -16,8 +16,8 @@ Public Class Project
     Private m_sName As String
     Private m_sCurrentFile As String
     Private m_sCurrentFolder As String
-    Private m_sDeCompiler As Boolean
-    Private m_sCompiler As Boolean
+    Private m_bDeCompiler As Boolean
+    Private m_bCompiler As Boolean
 
 #End Region
 
@@ -99,21 +99,21 @@ Public Class Project
 
     Public Property DeCompiler() As Boolean
         Get
-            Return m_sDeCompiler
+            Return m_bDeCompiler
         End Get
         Set(ByVal value As Boolean)
-            m_sDeCompiler = value
-            m_sCompiler = Not (m_sDeCompiler)
+            m_bDeCompiler = value
+            m_bCompiler = Not (m_bDeCompiler)
         End Set
     End Property
 
     Public Property Compiler() As Boolean
         Get
-            Return m_sCompiler
+            Return m_bCompiler
         End Get
         Set(ByVal value As Boolean)
-            m_sCompiler = value
-            m_sDeCompiler = Not (m_sCompiler)
+            m_bCompiler = value
+            m_bDeCompiler = Not (m_bCompiler)
         End Set
     End Property
 
