@@ -238,8 +238,7 @@ Public Class frmDeCompiler
             MessageBox.Show("De-/Compiler log file not existing: " & sFileName)
             Exit Sub
         End If
-        Dim s As String = My.Computer.FileSystem.ReadAllText(sFileName)
-        c.Text = s
+        c.Text = My.Computer.FileSystem.ReadAllText(sFileName)
     End Sub
 
     ''' <summary>

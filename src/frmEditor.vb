@@ -55,7 +55,6 @@ Public Class frmEditor
         Try
             ' Execute the transformation and save the output.
             Dim myXslTrans As New XslCompiledTransform
-            Dim myUrl As String
 
             ' The stylesheet is loaded before the save, so a bad stylesheet path fails without
             ' overwriting the file.
@@ -67,8 +66,7 @@ Public Class frmEditor
 
             myXslTrans.Transform(objProject.CurrentFile, objProject.CurrentFolder + "\out\html\transformed.htm")
 
-            myUrl = objProject.CurrentFolder + "\out\html\transformed.htm"
-            WebBrowser1.Navigate(myUrl)
+            WebBrowser1.Navigate(objProject.CurrentFolder + "\out\html\transformed.htm")
 
         Catch ex As XsltException
             MessageBox.Show("XSL-Error: " & ex.Message)

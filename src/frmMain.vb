@@ -361,7 +361,7 @@ Public Class frmMain
         FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.MyDocuments
         ' On Cancel the folder stays as it was, but the log is still reset and the list reloaded.
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            objProject.CurrentFolder = FolderBrowserDialog1.SelectedPath.ToString
+            objProject.CurrentFolder = FolderBrowserDialog1.SelectedPath
         End If
 
         el.LogLevel = My.Settings.ApplicationLogLevel
@@ -464,7 +464,7 @@ Public Class frmMain
                 ' Show the Dialog.
                 If Me.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                    objProject.CurrentFile = OpenFileDialog1.FileName.ToString
+                    objProject.CurrentFile = OpenFileDialog1.FileName
 
                 Else
                     Exit Sub
@@ -571,7 +571,6 @@ Public Class frmMain
 
     Private Sub mnuEditValidate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditValidate.Click, ctxMenuMainFileValidate.Click
         Dim strSourceFile As String
-        Dim objRenderDocument As Boolean = False
         Dim intFiles As Integer
         Dim intCounter As Integer = 0
         Dim myListViewItem As ListViewItem

@@ -45,7 +45,7 @@ Public Class frmWelcome
                 FolderBrowserDialogProject.SelectedPath = objProject.CurrentFolder
                 If FolderBrowserDialogProject.ShowDialog() = DialogResult.OK Then
                     ' On cancel CurrentFolder stays as it was.
-                    objProject.CurrentFolder = FolderBrowserDialogProject.SelectedPath.ToString
+                    objProject.CurrentFolder = FolderBrowserDialogProject.SelectedPath
                 Else
                     ' raus hier, du elendiger Loser
                 End If
@@ -170,7 +170,7 @@ Public Class frmWelcome
             FolderBrowserDialogProject.ShowNewFolderButton = False
             FolderBrowserDialogProject.SelectedPath = objProject.CurrentFolder
             If FolderBrowserDialogProject.ShowDialog() = DialogResult.OK Then
-                objProject.CurrentFolder = FolderBrowserDialogProject.SelectedPath.ToString
+                objProject.CurrentFolder = FolderBrowserDialogProject.SelectedPath
             Else
                 ' raus hier, du elendiger Loser
             End If
